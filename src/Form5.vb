@@ -10,6 +10,7 @@ Partial Public Class Form5
     Friend WithEvents WebView21 As Microsoft.Web.WebView2.WinForms.WebView2
 
     Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Call InitializeAsync()
         CheckBox1.Checked = True
         RadioButton1.Checked = True
         Me.ActiveControl = ComboBox2
