@@ -68,6 +68,36 @@ Module Ui
     End Sub
 
     ''' <summary>
+    ''' Puts a folder first on PATH where the program's Shell("C:\PotPlayer\PotPlayerMini64.exe ...")
+    ''' calls reach the PotPlayer stand-in, as stubs/with-potplayer does, but with the stand-in's
+    ''' output kept in a file. Returns the lines printed there within ten seconds.
+    ''' </summary>
+    Public Function PlayerLines(expected As Integer, play As Action) As String()
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim played = Path.Combine(folder, "played")
+        Dim standIn = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/PotPlayerMini64"))
+        Directory.CreateDirectory(Path.Combine(folder, "C:/PotPlayer"))
+        For Each name In {"C:\PotPlayer\PotPlayerMini64.exe", "C:/PotPlayer/PotPlayerMini64.exe"}
+            File.WriteAllText(Path.Combine(folder, name), $"#!/bin/sh{vbLf}exec '{standIn}' ""$@"" >> '{played}'{vbLf}")
+        Next
+        Process.Start("chmod", $"-R +x ""{folder}""").WaitForExit()
+        Dim path0 = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & path0)
+        Try
+            play()
+            Dim watch = Stopwatch.StartNew()
+            Do
+                Thread.Sleep(50)
+                Dim lines = If(File.Exists(played), File.ReadAllLines(played), {})
+                If lines.Length >= expected OrElse watch.Elapsed.TotalSeconds > 10 Then Return lines
+            Loop
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path0)
+            Directory.Delete(folder, True)
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Counts the Async Sub handlers still running: each reports its start and end to the context
     ''' it starts on. Continuations go on to the Windows Forms context.
     ''' </summary>
