@@ -18,10 +18,7 @@ Namespace Microsoft.Web.WebView2.WinForms
         Public ReadOnly Property CoreWebView2 As Core.CoreWebView2
 
         ''' <summary>Setting it navigates, creating the core first when there is none.</summary>
-        Public Property Source As Uri
-            Get
-                Return If(Text = "", Nothing, New Uri(Text))
-            End Get
+        Public WriteOnly Property Source As Uri
             Set(value As Uri)
                 EnsureCoreWebView2Async(Nothing)
                 CoreWebView2.Navigate(value.ToString())
