@@ -9,7 +9,7 @@ Public Class Form4
     Private Sub FormWebView2_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' InitializeAsync is an Async Sub and is not awaited, so Load returns before the browser
         ' is ready. WebView21.CoreWebView2 stays Nothing until EnsureCoreWebView2Async completes.
-        ' Button1 and Button2 both use it and assume that has already happened.
+        ' Button1's JCBA path awaits it before navigating, and Button2 skips Stop while it is Nothing.
         InitializeAsync()
     End Sub
 
@@ -298,11 +298,12 @@ Public Class Form4
         Next p
 
         ' ExecuteScriptAsync is not awaited, so Stop() below can run before the click script has
-        ' finished. Both calls need CoreWebView2 to be initialized. The script clicks the same
-        ' player button that Button1 clicks after a JCBA page loads.
+        ' finished. Before CoreWebView2 is initialized there is nothing to stop, and Stop() is
+        ' skipped. The script clicks the same player button that Button1 clicks after a JCBA page
+        ' loads.
         WebView21.ExecuteScriptAsync("document.getElementsByClassName('radioPlayer__iframe')[0].contentWindow.document.getElementById('player_ui').shadowRoot.querySelector('.MuiButtonBase-root, .MuiIconButton-root').click()")
         ' Stop() stops any navigation or load still in progress in the embedded browser.
-        WebView21.CoreWebView2.Stop()
+        WebView21.CoreWebView2?.Stop()
 
         ' This closes every msedge window, including ones the user opened on their own.
         Dim ps4 As Process() = Process.GetProcessesByName("msedge")
@@ -476,7 +477,7 @@ Public Class Form4
 
         Dim HOKKAIDO16 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30045/livestream/playlist.m3u8"
         Dim HOKKAIDO18 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30032/livestream/playlist.m3u8"
-        Dim HOKKAIDO19 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30087/livestream/playlist.m3u8"
+        Dim HOKKAIDO19 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30015/livestream/playlist.m3u8"
 
         Dim TOUHOKU1 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30017/livestream/playlist.m3u8"
         Dim TOUHOKU2 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30007/livestream/playlist.m3u8"
@@ -511,7 +512,7 @@ Public Class Form4
         Dim KANTOU2 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30008/livestream/playlist.m3u8"
         Dim KANTOU3 As String = "C:\PotPlayer\PotPlayerMini64.exe mms://hdv4.nkansai.tv/tsukuba"
         Dim KANTOU4 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30033/livestream/playlist.m3u8"
-        Dim KANTOU5 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30033/livestream/playlist.m3u8"
+        Dim KANTOU5 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30046/livestream/playlist.m3u8"
         Dim KANTOU6 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30064/livestream/playlist.m3u8"
         Dim KANTOU7 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30039/livestream/playlist.m3u8"
         Dim KANTOU8 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30043/livestream/playlist.m3u8"
@@ -538,7 +539,7 @@ Public Class Form4
         Dim KANTOU48 As String = "C:\PotPlayer\PotPlayerMini64.exe mms://hdv3.nkansai.tv/toyota"
         Dim KANTOU50 As String = "http://cty-fm.com/"
 
-        Dim KANTOU51 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30004/livestream/playlist.m3u8"
+        Dim KANTOU51 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30040/livestream/playlist.m3u8"
 
         Dim KANSAI1 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30001/livestream/playlist.m3u8"
         Dim KANSAI8 As String = "C:\PotPlayer\PotPlayerMini64.exe http://mtist.as.smartstream.ne.jp/30006/livestream/playlist.m3u8"
@@ -632,7 +633,7 @@ Public Class Form4
             ElseIf result = "A007" Then
                 Shell(HOKKAIDO7, AppWinStyle.MinimizedFocus)
             ElseIf result = "A010" Then
-                System.Diagnostics.Process.Start(HOKKAIDO10)
+                Shell(HOKKAIDO10, AppWinStyle.MinimizedFocus)
             ElseIf result = "A011" Then
                 Shell(HOKKAIDO11, AppWinStyle.MinimizedFocus)
             ElseIf result = "A013" Then
@@ -641,15 +642,15 @@ Public Class Form4
                 ' by the Shell branches, and not minimized.
                 System.Diagnostics.Process.Start(HOKKAIDO13)
             ElseIf result = "A014" Then
-                System.Diagnostics.Process.Start(HOKKAIDO14)
+                Shell(HOKKAIDO14, AppWinStyle.MinimizedFocus)
             ElseIf result = "A015" Then
                 Shell(HOKKAIDO15, AppWinStyle.MinimizedFocus)
             ElseIf result = "A016" Then
                 Shell(HOKKAIDO16, AppWinStyle.MinimizedFocus)
             ElseIf result = "A018" Then
-                Shell(HOKKAIDO15, AppWinStyle.MinimizedFocus)
+                Shell(HOKKAIDO18, AppWinStyle.MinimizedFocus)
             ElseIf result = "A019" Then
-                Shell(HOKKAIDO16, AppWinStyle.MinimizedFocus)
+                Shell(HOKKAIDO19, AppWinStyle.MinimizedFocus)
 
             ElseIf result = "B001" Then
                 Shell(TOUHOKU1, AppWinStyle.MinimizedFocus)
@@ -660,7 +661,7 @@ Public Class Form4
             ElseIf result = "B004" Then
                 Shell(TOUHOKU4, AppWinStyle.MinimizedFocus)
             ElseIf result = "B005" Then
-                System.Diagnostics.Process.Start(TOUHOKU5)
+                Shell(TOUHOKU5, AppWinStyle.MinimizedFocus)
             ElseIf result = "B006" Then
                 Shell(TOUHOKU6, AppWinStyle.MinimizedFocus)
             ElseIf result = "B007" Then
@@ -676,7 +677,7 @@ Public Class Form4
             ElseIf result = "B013" Then
                 Shell(TOUHOKU12, AppWinStyle.MinimizedFocus)
             ElseIf result = "B015" Then
-                System.Diagnostics.Process.Start(TOUHOKU13)
+                Shell(TOUHOKU13, AppWinStyle.MinimizedFocus)
             ElseIf result = "B022" Then
                 System.Diagnostics.Process.Start(TOUHOKU16)
             ElseIf result = "B023" Then
@@ -686,7 +687,7 @@ Public Class Form4
             ElseIf result = "B025" Then
                 Shell(TOUHOKU19, AppWinStyle.MinimizedFocus)
             ElseIf result = "B026" Then
-                System.Diagnostics.Process.Start(TOUHOKU20)
+                Shell(TOUHOKU20, AppWinStyle.MinimizedFocus)
             ElseIf result = "B027" Then
                 Shell(TOUHOKU21, AppWinStyle.MinimizedFocus)
             ElseIf result = "B028" Then
@@ -701,7 +702,7 @@ Public Class Form4
             ElseIf result = "C004" Then
                 Shell(KANTOU2, AppWinStyle.MinimizedFocus)
             ElseIf result = "C005" Then
-                System.Diagnostics.Process.Start(KANTOU3)
+                Shell(KANTOU3, AppWinStyle.MinimizedFocus)
             ElseIf result = "C006" Then
                 Shell(KANTOU4, AppWinStyle.MinimizedFocus)
             ElseIf result = "C007" Then
@@ -753,18 +754,18 @@ Public Class Form4
             ElseIf result = "D004" Then
                 System.Diagnostics.Process.Start(KANTOU45)
             ElseIf result = "D005" Then
-                System.Diagnostics.Process.Start(KANTOU48)
+                Shell(KANTOU48, AppWinStyle.MinimizedFocus)
             ElseIf result = "D008" Then
                 System.Diagnostics.Process.Start(KANTOU50)
             ElseIf result = "D009" Then
                 Shell(KANTOU51, AppWinStyle.MinimizedFocus)
 
             ElseIf result = "E001" Then
-                System.Diagnostics.Process.Start(KANSAI1)
+                Shell(KANSAI1, AppWinStyle.MinimizedFocus)
             ElseIf result = "E004" Then
                 Shell(KANSAI8, AppWinStyle.MinimizedFocus)
             ElseIf result = "F001" Then
-                System.Diagnostics.Process.Start(KANSAI9)
+                Shell(KANSAI9, AppWinStyle.MinimizedFocus)
             ElseIf result = "F002" Then
                 System.Diagnostics.Process.Start(KANSAI10)
             ElseIf result = "F008" Then
@@ -776,13 +777,13 @@ Public Class Form4
             ElseIf result = "F014" Then
                 Shell(KANSAI15, AppWinStyle.MinimizedFocus)
             ElseIf result = "F015" Then
-                System.Diagnostics.Process.Start(KANSAI16)
+                Shell(KANSAI16, AppWinStyle.MinimizedFocus)
             ElseIf result = "F016" Then
-                System.Diagnostics.Process.Start(KANSAI17)
+                Shell(KANSAI17, AppWinStyle.MinimizedFocus)
             ElseIf result = "F019" Then
                 Shell(KANSAI19, AppWinStyle.MinimizedFocus)
             ElseIf result = "F020" Then
-                Shell(KANSAI19, AppWinStyle.MinimizedFocus)
+                Shell(KANSAI20, AppWinStyle.MinimizedFocus)
 
             ElseIf result = "G001" Then
                 Shell(SHIKOKU1, AppWinStyle.MinimizedFocus)
@@ -796,7 +797,7 @@ Public Class Form4
             ElseIf result = "H001" Then
                 Shell(KYUUSHUU1, AppWinStyle.MinimizedFocus)
             ElseIf result = "H004" Then
-                System.Diagnostics.Process.Start(KYUUSHUU4)
+                Shell(KYUUSHUU4, AppWinStyle.MinimizedFocus)
             ElseIf result = "H006" Then
                 Shell(KYUUSHUU6, AppWinStyle.MinimizedFocus)
             ElseIf result = "H007" Then
@@ -811,13 +812,13 @@ Public Class Form4
             ElseIf result = "I013" Then
                 Shell(OKINAWA3, AppWinStyle.MinimizedFocus)
             ElseIf result = "I014" Then
-                System.Diagnostics.Process.Start(OKINAWA4)
+                Shell(OKINAWA4, AppWinStyle.MinimizedFocus)
             ElseIf result = "I015" Then
-                System.Diagnostics.Process.Start(OKINAWA5)
+                Shell(OKINAWA5, AppWinStyle.MinimizedFocus)
             ElseIf result = "I016" Then
                 Shell(OKINAWA6, AppWinStyle.MinimizedFocus)
             ElseIf result = "I018" Then
-                System.Diagnostics.Process.Start(OKINAWA8)
+                Shell(OKINAWA8, AppWinStyle.MinimizedFocus)
             ElseIf result = "I019" Then
                 Shell(OKINAWA9, AppWinStyle.MinimizedFocus)
             ElseIf result = "I020" Then
@@ -990,6 +991,9 @@ JCBA:
         ' Only one of the two radio buttons can be checked, because both sit directly on the form.
         ' This block and the CSRA block never both start a station in one click.
         If RadioButton3.Checked Then
+            ' The browser may still be initializing (the Thread.Sleep above holds up the UI thread),
+            ' so wait for it before navigating.
+            Await WebView21.EnsureCoreWebView2Async(Nothing)
             ' As in the CSRA block, this reads SelectedItem. The placeholder check at the top only
             ' looked at Text.
             Dim STRNG As String = ComboBox3.SelectedItem

@@ -24,6 +24,33 @@ Public Class CsraJcbaTests
     End Sub
 
     <Fact>
+    Public Sub EachCsraStationPlaysItsOwnStream()
+        Dim entries = {"A010北海道：音/ラジオカロスサッポロ(札幌市)", "A014北海道：音/FMしろいし(札幌市)",
+                       "A018北海道：●動画/さっぽろ村ラジオ(札幌市)", "A019北海道：●FMメイプル(北広島市)",
+                       "C007関東：●かわさきFM(川崎市)", "D009東海：●FM EGAO(岡崎市)",
+                       "E001信越：■FM++FM N1(野々市市)", "F020近畿：●FMおとくに(乙訓地域)"}
+        Dim played = PlayerLines(entries.Length, Sub()
+                                                     Run(Sub()
+                                                             Dim csra = Forms.Form4
+                                                             csra.Show()
+                                                             csra.RadioButton1.Checked = True
+                                                             For Each entry In entries
+                                                                 csra.ComboBox1.SelectedItem = entry
+                                                                 Click(csra.Button1)
+                                                             Next
+                                                         End Sub)
+                                                 End Sub)
+        Assert.Equal({"PotPlayerMini64 play mms://hdv2.nkansai.tv/radiokaros",
+                      "PotPlayerMini64 play mms://hdv5.nkansai.tv/shiroishi",
+                      "PotPlayerMini64 play http://mtist.as.smartstream.ne.jp/30032/livestream/playlist.m3u8",
+                      "PotPlayerMini64 play http://mtist.as.smartstream.ne.jp/30015/livestream/playlist.m3u8",
+                      "PotPlayerMini64 play http://mtist.as.smartstream.ne.jp/30046/livestream/playlist.m3u8",
+                      "PotPlayerMini64 play http://mtist.as.smartstream.ne.jp/30040/livestream/playlist.m3u8",
+                      "PotPlayerMini64 play http://mtist.as.smartstream.ne.jp/30001/livestream/playlist.m3u8",
+                      "PotPlayerMini64 play http://mtist.as.smartstream.ne.jp/30063/livestream/playlist.m3u8"}, played)
+    End Sub
+
+    <Fact>
     Public Sub JcbaStartOpensTheStationPageAndClicksItsPlayer()
         Dim printed = Run(Sub()
                               Dim jcba = Forms.Form4
