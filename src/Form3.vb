@@ -14,8 +14,8 @@ Public Class Form3
 
     Private Sub FormWebView2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' EnsureCoreWebView2Async is not awaited here, so Load returns at once.
-        ' WebView21.CoreWebView2 stays Nothing until initialisation completes. Every
-        ' CoreWebView2.Navigate call in Button1_Click depends on it having finished.
+        ' WebView21.CoreWebView2 stays Nothing until initialisation completes. Button1_Click
+        ' awaits it before its first CoreWebView2.Navigate call, and Stop skips the view until then.
         Call InitializeAsync()
     End Sub
 
@@ -158,7 +158,7 @@ Public Class Form3
         ComboBox1.Text = "   Select radiko All !"
     End Sub
     'Stopボタン
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Async Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         '広域事前チェック
         Form6.Focus()
         ' Each Focus call comes before its Close, and all four forms are closed before the
@@ -192,8 +192,8 @@ Public Class Form3
         WebView21.ExecuteScriptAsync("document.getElementsByClassName('play-radio item btn btn--primary btn--x-large btn--stop')[0].click()")   'Stopボタンクリック
 
         ' CoreWebView2.Stop halts any page load in progress.
-        WebView21.CoreWebView2.Stop()       'Web強制終了
-        Task.Delay(2000)                    'Wait2秒
+        WebView21.CoreWebView2?.Stop()      'Web強制終了
+        Await Task.Delay(2000)              'Wait2秒
         Dim process2() As Process = Process.GetProcessesByName("msedge")
         Dim p2 As Process
         For Each p2 In process2
@@ -385,6 +385,7 @@ Public Class Form3
         ' Thread.Sleep blocks the UI thread for 2000 ms. The form does not repaint or react to
         ' clicks during that time, and the WebView is not touched until it ends.
         System.Threading.Thread.Sleep(2000)     '空白Wait
+        Await WebView21.EnsureCoreWebView2Async(Nothing)
 
         'Radio選択＆Startボタン処理
 
@@ -488,7 +489,7 @@ Public Class Form3
             '信越(6)
             Dim URL301 As String = "Https://radiko.jp/#!/live/SBC"                  'SBCラジオ(長野)
             Dim URL302 As String = "Https://radiko.jp/#!/live/FMN"                  'FM長野(長野)
-            Dim URL303 As String = "Https://radiko.jp/#!/live/YBC"                  'YBS RADIO(山梨)
+            Dim URL303 As String = "Https://radiko.jp/#!/live/YBS"                  'YBS RADIO(山梨)
             Dim URL304 As String = "Https://radiko.jp/#!/live/FM-FUJI"              'FM FUJI(山梨)
             Dim URL305 As String = "Https://radiko.jp/#!/live/BSN"                  'BSNラジオ(新潟)
             Dim URL306 As String = "Https://radiko.jp/#!/live/FMNIIGATA"            'FM NIIGATA(新潟)
@@ -507,7 +508,7 @@ Public Class Form3
 
             Dim URL308 As String = "Https://radiko.jp/#!/live/CBC"                  'CBCラジジオ(愛知)
             Dim URL309 As String = "Https://radiko.jp/#!/live/TOKAIRADIO"           '東海ラジオ(愛知)
-            Dim URL310 As String = "Https://radiko.jp/#!/live/ZlP-FM"               'ZIP-FM(愛知)
+            Dim URL310 As String = "Https://radiko.jp/#!/live/ZIP-FM"               'ZIP-FM(愛知)
             Dim URL311 As String = "Https://radiko.jp/#!/live/FMAICHI"              'FM AICHI(愛知)
 
             Dim URL312 As String = "Https://radiko.jp/#!/live/GBS"                  'ぎふチャン(岐阜)
@@ -584,7 +585,7 @@ Public Class Form3
             '沖縄(3)
             Dim URL533 As String = "Https://radiko.jp/#!/live/RBC"                  'RBCiラジオ(沖縄)
             Dim URL534 As String = "Https://radiko.jp/#!/live/ROK"                  'ROKラジオ沖縄(沖縄)
-            Dim URL535 As String = "Https://radiko.jp/#!/live/FM_OKINAVVA"          'FM 沖縄(沖縄)
+            Dim URL535 As String = "Https://radiko.jp/#!/live/FM_OKINAWA"           'FM 沖縄(沖縄)
 
 
             '証明書確認

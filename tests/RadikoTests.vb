@@ -30,6 +30,24 @@ Public Class RadikoTests
     End Sub
 
     <Fact>
+    Public Sub EachListedStationOpensItsOwnPage()
+        Dim printed = Run(Sub()
+                              Dim radiko = Forms.Form3
+                              radiko.Show()
+                              radiko.RadioButton14.Checked = True
+                              radiko.RadioButton16.Checked = True
+                              For Each entry In {"P303信越：YBS RADIO(山梨)", "P405中部：ZIP-FM(愛知)", "P719沖縄：FM 沖縄(沖縄)"}
+                                  radiko.ComboBox1.SelectedItem = entry
+                                  Click(radiko.Button1)
+                              Next
+                          End Sub)
+        Assert.Equal({"WebView2 navigate Https://radiko.jp/#!/live/YBS",
+                      "WebView2 navigate Https://radiko.jp/#!/live/ZIP-FM",
+                      "WebView2 navigate Https://radiko.jp/#!/live/FM_OKINAWA"},
+                     printed.Where(Function(line) line.StartsWith("WebView2 navigate")))
+    End Sub
+
+    <Fact>
     Public Sub AllStationsAsPremiumMemberLogInBeforeTheStationPage()
         Dim printed = Run(Sub()
                               Dim radiko = Forms.Form3
