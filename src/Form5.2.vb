@@ -7,7 +7,8 @@ Partial Public Class Form5
     ''' <summary>
     ''' Runs when the station is picked. The first four characters of the selected item are its
     ''' code: "Lnnn" for a portal station, "Wnnn" for a web station. Each Await gives control back
-    ''' to the form, so a second click can start another run while this one is still waiting.
+    ''' to the form, so the button is disabled until the run ends: a second click can't start
+    ''' another run while this one is still waiting.
     ''' </summary>
     Private Async Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
@@ -28,6 +29,7 @@ Partial Public Class Form5
             Application.Restart()
 
         Else
+            Button1.Enabled = False
             ' Closes the three player forms before a new station starts. Referring to a default
             ' form instance creates it if none exists, so these lines are harmless when a form was
             ' never opened.
@@ -164,9 +166,7 @@ Partial Public Class Form5
             ' Each matched branch clicks one channel by its portal id and jumps straight to
             ' Finish, so later region tabs are never touched.
             If HdKzu = "L101" Then
-                ' The same id is used for L324. The selector is not limited to the open tab, so it
-                ' clicks the first element in document order that carries the id.
-                Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30057""]').click();")
+                Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30058""]').click();")
                 GoTo Finish
 
             ElseIf HdKzu = "L102" Then
@@ -198,9 +198,7 @@ Partial Public Class Form5
                 GoTo Finish
 
             ElseIf HdKzu = "L109" Then
-                Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30065""]').click();")
-                ' The same id is used for L321, and the first match in the document is the one
-                ' clicked.
+                Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30090""]').click();")
                 GoTo Finish
 
             ElseIf HdKzu = "L110" Then
@@ -256,9 +254,7 @@ ChTohoku:
                 GoTo Finish
 
             ElseIf HdKzu = "L207" Then
-                ' The same id is used for L815, and the first match in the document is the one
-                ' clicked.
-                Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30055""]').click();")
+                Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30056""]').click();")
                 GoTo Finish
 
             ElseIf HdKzu = "L208" Then
@@ -398,7 +394,6 @@ ChKanto:
                 GoTo Finish
 
             ElseIf HdKzu = "L321" Then
-                ' Same id as L109, so whichever element comes first in the document is clicked.
                 Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30065""]').click();")
                 GoTo Finish
 
@@ -413,7 +408,6 @@ ChKanto:
                 GoTo Finish
 
             ElseIf HdKzu = "L324" Then
-                ' Same id as L101, so whichever element comes first in the document is clicked.
                 Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30057""]').click();")
                 GoTo Finish
 
@@ -621,7 +615,6 @@ ChKyushuOkinawa:
                 GoTo Finish
 
             ElseIf HdKzu = "L815" Then
-                ' Same id as L207, so whichever element comes first in the document is clicked.
                 Await WebView21.ExecuteScriptAsync("document.querySelector('.clickableCh[data-channel-id=""30055""]').click();")
                 GoTo Finish
 
@@ -668,6 +661,7 @@ Finish:
             ' The handler's task completes only after this last wait, three seconds after the
             ' final click or page launch.
             Await Task.Delay(3000)
+            Button1.Enabled = True
 
         End If
     End Sub

@@ -172,9 +172,9 @@ Partial Public Class Form5
             Rdk.CloseMainWindow()
         Next
 
-        ' CoreWebView2 is Nothing until InitializeAsync has finished, and calling Navigate before
-        ' then throws.
-        WebView21.CoreWebView2.Navigate("about:blank")
+        ' CoreWebView2 is Nothing until InitializeAsync has finished; until then the view shows
+        ' nothing and there is nothing to blank.
+        WebView21.CoreWebView2?.Navigate("about:blank")
 
     End Sub
 
@@ -242,14 +242,12 @@ Partial Public Class Form5
             IE.CloseMainWindow()
         Next
         Dim ps6() As Process = Process.GetProcessesByName("msedge")
-        ' Unlike the other buttons, this one force-kills Edge and RadikoPlayer, so every open Edge
-        ' window on the machine ends without a chance to save state.
         For Each Edg As Process In ps6
-            Edg.Kill()
+            Edg.CloseMainWindow()
         Next
         Dim ps7() As Process = Process.GetProcessesByName("RadikoPlayer")
         For Each Rdk As Process In ps7
-            Rdk.Kill()
+            Rdk.CloseMainWindow()
         Next
 
         Form1.Close()

@@ -54,11 +54,13 @@ Module Ui
         Return printed.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
-    ''' <summary>Clicks the button and pumps the message loop until its handler has finished.</summary>
-    Public Sub Click(button As Button)
+    ''' <summary>Clicks the button, times times in a row, and pumps the message loop until its handlers have finished.</summary>
+    Public Sub Click(button As Button, Optional times As Integer = 1)
         Dim handlers As New Operations()
         SynchronizationContext.SetSynchronizationContext(handlers)
-        button.PerformClick()
+        For i = 1 To times
+            button.PerformClick()
+        Next
         Dim watch = Stopwatch.StartNew()
         While handlers.Running > 0 AndAlso watch.Elapsed.TotalSeconds < 60
             Application.DoEvents()
