@@ -73,15 +73,15 @@ Partial Public Class Form5
             ' loading has finished.
             Await Task.Delay(1000)
 
-            Dim ut As String
+            Dim youTubeUrl As String
             ' The three web-station addresses are only used in the WebRadio block.
-            ut = "https://www.youtube.com/channel/UCrmrlj7MTToUHUwhkLXLCKQ"
+            youTubeUrl = "https://www.youtube.com/channel/UCrmrlj7MTToUHUwhkLXLCKQ"
 
-            Dim aut As String
-            aut = "https://www.uniqueradio.jp/agplayer5/player.php"
+            Dim agPlayerUrl As String
+            agPlayerUrl = "https://www.uniqueradio.jp/agplayer5/player.php"
 
-            Dim ohot As String
-            ohot = "http://ottava.jp/"
+            Dim ottavaUrl As String
+            ottavaUrl = "http://ottava.jp/"
 
 
             Dim str As String
@@ -106,17 +106,9 @@ Partial Public Class Form5
                 Form6.Show()
 
             Else
-                Dim ni As String
-                Dim lftni As String
-                Dim lftW As String
-
-                ni = Me.ComboBox1.SelectedItem
-                lftni = Microsoft.VisualBasic.Left(ni, 4)
-
-                lftW = Microsoft.VisualBasic.Left(ni, 1)
                 ' Web stations skip every region and channel click and only open a page in the
                 ' default browser.
-                If lftW = "W" Then
+                If lftstr = "W" Then
                     GoTo WebRadio
                 End If
 
@@ -646,14 +638,14 @@ WebRadio:
             If HdWKzu = "W101" Then
                 ' On this framework Process.Start with an address uses the shell by default, so
                 ' the page opens in the default browser, not in the embedded view.
-                Process.Start(ut)
+                Process.Start(youTubeUrl)
 
             ElseIf HdWKzu = "W102" Then
 
-                Process.Start(aut)
+                Process.Start(agPlayerUrl)
             ElseIf HdWKzu = "W108" Then
 
-                Process.Start(ohot)
+                Process.Start(ottavaUrl)
 
             End If
 
