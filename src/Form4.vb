@@ -603,14 +603,14 @@ Public Class Form4
                 ' screen, below this form's layout.
                 Form6.Location = New Point(0, 550)
                 Form6.Label2.Text = ComboBox1.Text
-                Form6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+                Form6.BackColor = Color.FromArgb(255, 224, 192)
                 Form6.Show()
             Else
                 Form6.StartPosition = FormStartPosition.Manual
                 Form6.Location = New Point(0, 550)
                 Form6.Label1.Text = "　　CSRA 放送中"
                 Form6.Label2.Text = ComboBox1.Text
-                Form6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+                Form6.BackColor = Color.FromArgb(255, 224, 192)
                 Form6.Show()
             End If
 
