@@ -26,9 +26,9 @@ Public Class Form3
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'タイトルバー消す
-        MaximizeBox = MaximizeBox = False
-        MinimizeBox = MinimizeBox = False
-        ControlBox = ControlBox = False
+        MaximizeBox = Not MaximizeBox
+        MinimizeBox = Not MinimizeBox
+        ControlBox = Not ControlBox
 
         ' Checked at every start, whatever value it had in the previous run.
         CheckBox1.Checked = True
@@ -321,7 +321,7 @@ Public Class Form3
         ' placeholder set at the end of Form3_Load begins. If rAll is checked and no station was
         ' picked from the list, the app closes and restarts instead of navigating. Me.Close raises
         ' FormClosing first, so the ID, PW and Lo/Pr choice are stored before Application.Restart.
-        If RadioButton14.Checked = True And rL = Chr(32) & Chr(32) & Chr(32) & "S" Then
+        If RadioButton14.Checked = True And rL = "   S" Then
             '1 Check radiko All
             MsgBox("Select radiko FM/radio after Check !" & vbCrLf & vbCrLf & "=== ReStart ? ===")
             Me.Close()
